@@ -9,9 +9,9 @@ Partial Public Class Form1
     ''' sweep, 3 hopping. pre_start, pre_stop and pre_step feed the point-count limits that are
     ''' rebuilt when hopping is left.
     ''' </summary>
-    Dim SweepMode As Integer
+    Dim SweepMode As Integer = 2
     Dim pre_step, pre_start, pre_stop As Decimal
-    Dim StartStop, frequencyStep As Boolean
+    Dim StartStop As Boolean, frequencyStep As Boolean = True
 	Private Sub conSweepBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles conSweepBtn.Click
 		conSweepBtn.BackgroundImage = My.Resources.button3
 		conSweepBtn.Font = New System.Drawing.Font("Arial", 9, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))

@@ -53,19 +53,27 @@ Partial Public Class Form1
     Friend WithEvents USBComboBox As System.Windows.Forms.ComboBox
 
 #Region " General Settings "
+    ' The state the window shows at start: RF power on, one power level ("From"), and the OEM name
+    ' that picks the title.
+    Dim sweepStart As Boolean
+    Dim powerState As Boolean = True
+    Dim dsaState As Boolean = False
+    Dim oemName As String = My.Settings.OemName
+
     ''' <summary>
     ''' Clears the sweep flag and stops both timers so no tick handler runs against the form while
-    ''' it is being closed.
+    ''' it is being closed, then stores the entered values in My.Settings.
     ''' </summary>
-    Private Sub SG_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub SG_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         sweepStart = False
         Timer1.Stop()
         Timer2.Stop()
+        SaveConfig()
 
     End Sub
 
-    Private Sub SG_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SG_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' GR-405 is tested first, so a name containing both strings gets the GR-405 title; any
         ' other name leaves the title unchanged.
         If oemName.Contains("GR-405") Then
@@ -133,6 +141,16 @@ Partial Public Class Form1
         My.Settings.UserPoint = CInt(userPointSpinner.Value)
         My.Settings.FreqStart = freqStartSpinner.Value
         My.Settings.FreqStop = freqStopSpinner.Value
+    End Sub
+    ''' <summary>
+    ''' Mono's X11 driver stacks the overlapping controls in the order their windows were made, so
+    ''' the panels' background buttons hide the controls on them; raising each control from the
+    ''' back to the front restores the designer's order.
+    ''' </summary>
+    Private Sub SG_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+        For i As Integer = 1 To Controls.Count
+            Controls(Controls.Count - 1).BringToFront()
+        Next
     End Sub
 #End Region
 End Class
