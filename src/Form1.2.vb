@@ -167,4 +167,13 @@ Partial Public Class Form1
 		userPointSpinner.Value = 2
 		Label2.Focus()
 	End Sub
+	''' <summary>
+	''' Shows one button of a pair as selected and the other as plain, as the mode buttons do.
+	''' </summary>
+	Private Sub ShowSelected(ByVal selected As Button, ByVal plain As Button)
+		selected.BackgroundImage = My.Resources.button3
+		selected.Font = New System.Drawing.Font("Arial", 9, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+		plain.BackgroundImage = My.Resources.button1
+		plain.Font = New System.Drawing.Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+	End Sub
 End Class

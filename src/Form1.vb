@@ -153,4 +153,55 @@ Partial Public Class Form1
         Next
     End Sub
 #End Region
+
+#Region " Device "
+    ''' <summary>
+    ''' Sends one command line to the generator; nothing is sent while the port is closed.
+    ''' </summary>
+    Private Sub SendCommand(ByVal command As String)
+        If SerialPort.IsOpen Then SerialPort.WriteLine(command)
+    End Sub
+
+    Private Sub USBComboBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles USBComboBox.Click
+        USBComboBox.Items.Clear()
+        USBComboBox.Items.AddRange(System.IO.Ports.SerialPort.GetPortNames())
+    End Sub
+
+    ''' <summary>
+    ''' While the port is closed and one is chosen, opens it and asks the generator who it is; the
+    ''' answer is "model,serial,min MHz,max MHz". Without an answer the port is closed again and a
+    ''' later tick retries.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        If SerialPort.IsOpen OrElse USBComboBox.Text = "" Then Exit Sub
+        Try
+            SerialPort.PortName = USBComboBox.Text
+            SerialPort.Open()
+            SerialPort.DiscardInBuffer()
+            SerialPort.WriteLine("*IDN?")
+            Dim idn() As String = SerialPort.ReadLine().Trim().Split(","c)
+            modelLabel.Text = idn(0)
+            serialLabel.Text = idn(1)
+            freqStartLabel.Text = idn(2)
+            freqStopLabel.Text = idn(3)
+            SweepStartBtn.Enabled = True
+        Catch ex As Exception
+            SerialPort.Close()
+        End Try
+    End Sub
+
+    Private Sub PowerOnBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerOnBtn.Click
+        powerState = True
+        ShowSelected(PowerOnBtn, PowerOffBtn)
+        SendCommand("OUTP ON")
+        Label2.Focus()
+    End Sub
+
+    Private Sub PowerOffBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerOffBtn.Click
+        powerState = False
+        ShowSelected(PowerOffBtn, PowerOnBtn)
+        SendCommand("OUTP OFF")
+        Label2.Focus()
+    End Sub
+#End Region
 End Class
