@@ -156,6 +156,9 @@ Partial Public Class Form1
 			userPointSpinner.BackColor = Color.FromArgb(116, 132, 135)
 			userStepBtn.Enabled = False
 		End If
+		pre_start = freqStartSpinner.Value
+		pre_stop = freqStopSpinner.Value
+		pre_step = userStepSpinner.Value
 		SweepMode = 3
 		If StartStop = False Then
 			freqStopSpinner.Enabled = True
@@ -175,5 +178,115 @@ Partial Public Class Form1
 		selected.Font = New System.Drawing.Font("Arial", 9, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
 		plain.BackgroundImage = My.Resources.button1
 		plain.Font = New System.Drawing.Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+	End Sub
+	Private Sub SetLive(ByVal spinner As NumericUpDown, ByVal live As Boolean)
+		spinner.Enabled = live
+		spinner.BackColor = If(live, Color.FromArgb(187, 220, 255), Color.FromArgb(116, 132, 135))
+	End Sub
+	Private Sub userStepBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles userStepBtn.Click
+		frequencyStep = True
+		ShowSelected(userStepBtn, userPointBtn)
+		Step_User2Button.BackgroundImage = My.Resources.button3
+		Step_Point2Button.BackgroundImage = My.Resources.button1
+		SetLive(userStepSpinner, True)
+		SetLive(userPointSpinner, False)
+		Label2.Focus()
+	End Sub
+	Private Sub userPointBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles userPointBtn.Click
+		frequencyStep = False
+		ShowSelected(userPointBtn, userStepBtn)
+		Step_Point2Button.BackgroundImage = My.Resources.button3
+		Step_User2Button.BackgroundImage = My.Resources.button1
+		SetLive(userPointSpinner, True)
+		SetLive(userStepSpinner, False)
+		' The point range the sweep buttons build, from the current start, stop and step.
+		userPointSpinner.Minimum = Conversion.Fix((freqStopSpinner.Value - freqStartSpinner.Value) / 100) + 1
+		userPointSpinner.Maximum = Conversion.Fix((freqStopSpinner.Value - freqStartSpinner.Value) * 100 + 0.001) + 1
+		userPointSpinner.Value = Conversion.Fix((freqStopSpinner.Value - freqStartSpinner.Value) / userStepSpinner.Value + 0.001) + 1
+		Label2.Focus()
+	End Sub
+	Private Sub powerFromBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles powerFromBtn.Click
+		dsaState = False
+		ShowSelected(powerFromBtn, powerToBtn)
+		Power_Level2Button.BackgroundImage = My.Resources.button3
+		Power_Sweep2Button.BackgroundImage = My.Resources.button1
+		SetLive(powerToSpinner, False)
+		Label2.Focus()
+	End Sub
+	Private Sub powerToBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles powerToBtn.Click
+		dsaState = True
+		ShowSelected(powerToBtn, powerFromBtn)
+		Power_Sweep2Button.BackgroundImage = My.Resources.button3
+		Power_Level2Button.BackgroundImage = My.Resources.button1
+		SetLive(powerToSpinner, True)
+		Label2.Focus()
+	End Sub
+	''' <summary>
+	''' Shows a new current frequency and sends it, plus the offset (in 10 kHz), to the generator.
+	''' </summary>
+	Private Sub SetFrequency(ByVal frequency As Decimal)
+		freqCurrentSpinner.Value = frequency
+		FreqTrackBar.Value = CType(frequency * 100, Integer)
+		SendCommand("FREQ " & (frequency + freqOffsetSpinner.Value / 100).ToString("0.00", Globalization.CultureInfo.InvariantCulture))
+	End Sub
+	Private Sub SetPower(ByVal power As Decimal)
+		powerCurrentSpinner.Value = power
+		SendCommand("POW " & CInt(power))
+	End Sub
+	''' <summary>
+	''' Starts a run at the start frequency and the From power, or ends the running one.
+	''' </summary>
+	Private Sub SweepStartBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SweepStartBtn.Click
+		If StartStop = False Then
+			StartStop = True
+			sweepStart = True
+			SweepStartBtn.Text = "Stop"
+			freqStopSpinner.Enabled = False
+			' A timer takes no interval below 1 ms, so a dwell of 0 ms runs at 1 ms.
+			Timer2.Interval = Math.Max(1, CInt(timeDelaySpinner.Value))
+			SetFrequency(freqStartSpinner.Value)
+			SetPower(powerFromSpinner.Value)
+		Else
+			StartStop = False
+			sweepStart = False
+			SweepStartBtn.Text = "Start"
+			If SweepMode <> 0 Then freqStopSpinner.Enabled = True
+		End If
+		Label2.Focus()
+	End Sub
+	''' <summary>
+	''' One dwell of a run: the sweeps step by the step size (or the span over the point count),
+	''' Single Sweep ends after stop and Continuous Sweep starts over, Hopping alternates start and
+	''' stop, Single Point stays. A power sweep moves 1 dB a tick from From to To, then starts over.
+	''' </summary>
+	Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+		If Not sweepStart Then Exit Sub
+		Dim frequency As Decimal = freqCurrentSpinner.Value
+		If SweepMode = 1 Or SweepMode = 2 Then
+			If frequencyStep = True Then
+				frequency += userStepSpinner.Value
+			Else
+				frequency += (freqStopSpinner.Value - freqStartSpinner.Value) / (userPointSpinner.Value - 1)
+			End If
+			' Compared in hundredths, so that steps of a third of a span still reach stop.
+			If Math.Round(frequency, 2) > freqStopSpinner.Value Then
+				If SweepMode = 1 Then
+					SweepStartBtn_Click(sender, e)
+					Exit Sub
+				End If
+				frequency = freqStartSpinner.Value
+			End If
+			SetFrequency(frequency)
+		ElseIf SweepMode = 3 Then
+			SetFrequency(If(frequency = freqStartSpinner.Value, freqStopSpinner.Value, freqStartSpinner.Value))
+		End If
+		If dsaState Then
+			Dim power As Decimal = powerCurrentSpinner.Value
+			If power = powerToSpinner.Value Then
+				SetPower(powerFromSpinner.Value)
+			Else
+				SetPower(power + Math.Sign(powerToSpinner.Value - power))
+			End If
+		End If
 	End Sub
 End Class
