@@ -3,14 +3,13 @@
 <Collection("UI")>
 Public Class RunTests
     ' Sets the range and starts a run; Timer2 then only ticks when a test raises it.
-    Private Shared Function StartRun(ByVal form As Form1, ByVal start As Decimal, ByVal [stop] As Decimal) As Form1
+    Private Shared Sub StartRun(ByVal form As Form1, ByVal start As Decimal, ByVal [stop] As Decimal)
         form.freqStopSpinner.Value = [stop]
         form.freqStartSpinner.Value = start
         form.timeDelaySpinner.Value = 1000
         form.SweepStartBtn.Enabled = True
         form.SweepStartBtn.PerformClick()
-        Return form
-    End Function
+    End Sub
 
     Private Shared Function Ticks(ByVal form As Form1, ByVal count As Integer) As Decimal()
         Dim seen As New List(Of Decimal)
