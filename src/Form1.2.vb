@@ -257,7 +257,8 @@ Partial Public Class Form1
 	''' <summary>
 	''' One dwell of a run: the sweeps step by the step size (or the span over the point count),
 	''' Single Sweep ends after stop and Continuous Sweep starts over, Hopping alternates start and
-	''' stop, Single Point stays. A power sweep moves 1 dB a tick from From to To, then starts over.
+	''' stop, Single Point stays; a point count of 1 is the start alone. A power sweep moves 1 dB a
+	''' tick from From to To, then starts over.
 	''' </summary>
 	Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
 		If Not sweepStart Then Exit Sub
@@ -265,8 +266,11 @@ Partial Public Class Form1
 		If SweepMode = 1 Or SweepMode = 2 Then
 			If frequencyStep = True Then
 				frequency += userStepSpinner.Value
-			Else
+			ElseIf userPointSpinner.Value > 1 Then
 				frequency += (freqStopSpinner.Value - freqStartSpinner.Value) / (userPointSpinner.Value - 1)
+			Else
+				' One point (left so by Single Point) has no step: each dwell is past its end.
+				frequency = Decimal.MaxValue
 			End If
 			' Compared in hundredths, so that steps of a third of a span still reach stop.
 			If Math.Round(frequency, 2) > freqStopSpinner.Value Then

@@ -126,6 +126,26 @@ Public Class RunTests
     End Sub
 
     <Fact>
+    Public Sub OnePointLeftBySinglePoint_ContinuousStaysAtStart_SingleSweepEnds()
+        UI.Run(Sub()
+                   Dim form As Form1 = UI.Open()
+                   form.freqStartSpinner.Value = 100D
+                   form.userPointBtn.PerformClick()
+                   form.sinPointBtn.PerformClick()
+                   form.conSweepBtn.PerformClick()
+                   StartRun(form, 100D, 100D)
+                   Assert.Equal({100D, 100D}, Ticks(form, 2))
+                   Assert.Equal("Stop", form.SweepStartBtn.Text)
+                   form.SweepStartBtn.PerformClick()
+                   form.sinSweepBtn.PerformClick()
+                   StartRun(form, 100D, 100D)
+                   Assert.Equal({100D}, Ticks(form, 1))
+                   Assert.Equal("Start", form.SweepStartBtn.Text)
+                   form.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SinglePointWithZeroDwell_Stays_WhilePowerSweepStepsToToThenFrom()
         UI.Run(Sub()
                    Dim form As Form1 = UI.Open()
