@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' SweepMode records the selected button: 0 single frequency, 1 single sweep, 2 continuous
     ''' sweep, 3 hopping. pre_start, pre_stop and pre_step feed the point-count limits that are
-    ''' rebuilt when hopping is left.
+    ''' rebuilt when hopping or single frequency is left.
     ''' </summary>
     Dim SweepMode As Integer = 2
     Dim pre_step, pre_start, pre_stop As Decimal
@@ -41,8 +41,9 @@ Partial Public Class Form1
 		' The stop frequency is unlocked only while StartStop is False.
 		If StartStop = False Then freqStopSpinner.Enabled = True
 		' This must run before SweepMode is overwritten below, because it tests the previous mode.
-		' Hopping pinned the point count to 2, so the sweep range is rebuilt here.
-		If SweepMode = 3 Then
+		' Hopping pinned the point count to 2, and single frequency to 1, so the sweep range is
+		' rebuilt here.
+		If SweepMode = 3 Or SweepMode = 0 Then
 			' Example: start 1, stop 11, step 0.5 gives Minimum 1, Maximum 1001 and Value 21. The
 			' 0.001 lifts a quotient lying just under a whole number before Fix truncates it. A
 			' pre_step of zero throws DivideByZeroException, and a Value outside Minimum..Maximum
@@ -80,7 +81,7 @@ Partial Public Class Form1
 		End If
 		If StartStop = False Then freqStopSpinner.Enabled = True
 		' Same rebuild as in conSweepBtn_Click; the two must stay identical.
-		If SweepMode = 3 Then
+		If SweepMode = 3 Or SweepMode = 0 Then
 			userPointSpinner.Minimum = Conversion.Fix((pre_stop - pre_start) / 100) + 1
 			userPointSpinner.Maximum = Conversion.Fix((pre_stop - pre_start) * 100 + 0.001) + 1
 			userPointSpinner.Value = Conversion.Fix((pre_stop - pre_start) / pre_step + 0.001) + 1
@@ -114,6 +115,12 @@ Partial Public Class Form1
 			userPointSpinner.BackColor = Color.FromArgb(116, 132, 135)
 			userStepBtn.Enabled = False
 
+		End If
+		' The range in force before stop is forced to start, for the sweep buttons to rebuild.
+		If SweepMode <> 0 Then
+			pre_start = freqStartSpinner.Value
+			pre_stop = freqStopSpinner.Value
+			pre_step = userStepSpinner.Value
 		End If
 		SweepMode = 0
 		' A zero span: stop is forced to equal start.
@@ -257,8 +264,8 @@ Partial Public Class Form1
 	''' <summary>
 	''' One dwell of a run: the sweeps step by the step size (or the span over the point count),
 	''' Single Sweep ends after stop and Continuous Sweep starts over, Hopping alternates start and
-	''' stop, Single Point stays; a point count of 1 is the start alone. A power sweep moves 1 dB a
-	''' tick from From to To, then starts over.
+	''' stop, Single Point stays; a point count of 1 or a zero span is the start alone. A power
+	''' sweep moves 1 dB a tick from From to To, then starts over.
 	''' </summary>
 	Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
 		If Not sweepStart Then Exit Sub
@@ -266,10 +273,11 @@ Partial Public Class Form1
 		If SweepMode = 1 Or SweepMode = 2 Then
 			If frequencyStep = True Then
 				frequency += userStepSpinner.Value
-			ElseIf userPointSpinner.Value > 1 Then
+			ElseIf userPointSpinner.Value > 1 And freqStopSpinner.Value > freqStartSpinner.Value Then
 				frequency += (freqStopSpinner.Value - freqStartSpinner.Value) / (userPointSpinner.Value - 1)
 			Else
-				' One point (left so by Single Point) has no step: each dwell is past its end.
+				' One point, or a span of zero (left so by Single Point), has no step: each dwell is
+				' past its end.
 				frequency = Decimal.MaxValue
 			End If
 			' Compared in hundredths, so that steps of a third of a span still reach stop.

@@ -112,7 +112,7 @@ Public Class RunTests
     End Sub
 
     <Fact>
-    Public Sub PointCount_SplitsTheSpan_AndReachesStop()
+    Public Sub PointCount_SplitsTheSpan_AndReachesStop_AndOnePointIsTheStartAlone()
         UI.Run(Sub()
                    Dim form As Form1 = UI.Open()
                    form.freqStopSpinner.Value = 105D
@@ -121,18 +121,29 @@ Public Class RunTests
                    form.userPointSpinner.Value = 4
                    StartRun(form, 100D, 105D)
                    Assert.Equal({101.67D, 103.33D, 105D, 100D}, Ticks(form, 4))
+                   form.SweepStartBtn.PerformClick()
+                   form.userPointSpinner.Value = 1
+                   form.sinSweepBtn.PerformClick()
+                   StartRun(form, 100D, 105D)
+                   Assert.Equal({100D}, Ticks(form, 1))
+                   Assert.Equal("Start", form.SweepStartBtn.Text)
                    form.Close()
                End Sub)
     End Sub
 
     <Fact>
-    Public Sub OnePointLeftBySinglePoint_ContinuousStaysAtStart_SingleSweepEnds()
+    Public Sub LeavingSinglePoint_RebuildsThePointRange_AndItsZeroSpanStaysAtStartOrEnds()
         UI.Run(Sub()
                    Dim form As Form1 = UI.Open()
+                   form.freqStopSpinner.Value = 110D
                    form.freqStartSpinner.Value = 100D
+                   form.userStepSpinner.Value = 0.5D
                    form.userPointBtn.PerformClick()
                    form.sinPointBtn.PerformClick()
+                   form.sinPointBtn.PerformClick()
+                   Assert.Equal(1D, form.userPointSpinner.Maximum)
                    form.conSweepBtn.PerformClick()
+                   Assert.Equal({1D, 1001D, 21D}, {form.userPointSpinner.Minimum, form.userPointSpinner.Maximum, form.userPointSpinner.Value})
                    StartRun(form, 100D, 100D)
                    Assert.Equal({100D, 100D}, Ticks(form, 2))
                    Assert.Equal("Stop", form.SweepStartBtn.Text)
