@@ -48,9 +48,9 @@ Partial Public Class Form1
 			' 0.001 lifts a quotient lying just under a whole number before Fix truncates it. A
 			' pre_step of zero throws DivideByZeroException, and a Value outside Minimum..Maximum
 			' throws ArgumentOutOfRangeException.
-			userPointSpinner.Minimum = Conversion.Fix((pre_stop - pre_start) / 100) + 1
-			userPointSpinner.Maximum = Conversion.Fix((pre_stop - pre_start) * 100 + 0.001) + 1
-			userPointSpinner.Value = Conversion.Fix((pre_stop - pre_start) / pre_step + 0.001) + 1
+			userPointSpinner.Minimum = Fix((pre_stop - pre_start) / 100) + 1
+			userPointSpinner.Maximum = Fix((pre_stop - pre_start) * 100 + 0.001) + 1
+			userPointSpinner.Value = Fix((pre_stop - pre_start) / pre_step + 0.001) + 1
 		End If
 		SweepMode = 2
 		Label2.Focus()
@@ -82,9 +82,9 @@ Partial Public Class Form1
 		If StartStop = False Then freqStopSpinner.Enabled = True
 		' Same rebuild as in conSweepBtn_Click; the two must stay identical.
 		If SweepMode = 3 Or SweepMode = 0 Then
-			userPointSpinner.Minimum = Conversion.Fix((pre_stop - pre_start) / 100) + 1
-			userPointSpinner.Maximum = Conversion.Fix((pre_stop - pre_start) * 100 + 0.001) + 1
-			userPointSpinner.Value = Conversion.Fix((pre_stop - pre_start) / pre_step + 0.001) + 1
+			userPointSpinner.Minimum = Fix((pre_stop - pre_start) / 100) + 1
+			userPointSpinner.Maximum = Fix((pre_stop - pre_start) * 100 + 0.001) + 1
+			userPointSpinner.Value = Fix((pre_stop - pre_start) / pre_step + 0.001) + 1
 		End If
 		SweepMode = 1
 		Label2.Focus()
@@ -207,9 +207,9 @@ Partial Public Class Form1
 		SetLive(userPointSpinner, True)
 		SetLive(userStepSpinner, False)
 		' The point range the sweep buttons build, from the current start, stop and step.
-		userPointSpinner.Minimum = Conversion.Fix((freqStopSpinner.Value - freqStartSpinner.Value) / 100) + 1
-		userPointSpinner.Maximum = Conversion.Fix((freqStopSpinner.Value - freqStartSpinner.Value) * 100 + 0.001) + 1
-		userPointSpinner.Value = Conversion.Fix((freqStopSpinner.Value - freqStartSpinner.Value) / userStepSpinner.Value + 0.001) + 1
+		userPointSpinner.Minimum = Fix((freqStopSpinner.Value - freqStartSpinner.Value) / 100) + 1
+		userPointSpinner.Maximum = Fix((freqStopSpinner.Value - freqStartSpinner.Value) * 100 + 0.001) + 1
+		userPointSpinner.Value = Fix((freqStopSpinner.Value - freqStartSpinner.Value) / userStepSpinner.Value + 0.001) + 1
 		Label2.Focus()
 	End Sub
 	Private Sub powerFromBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles powerFromBtn.Click
