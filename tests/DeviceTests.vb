@@ -1,4 +1,4 @@
-' Jobs 6 and 7: the link to the generator's stand-in, and RF output on and off.
+' The link to the generator's stand-in, and RF output on and off.
 <Collection("UI")>
 Public Class DeviceTests
     <Fact>

@@ -1,5 +1,4 @@
-' Jobs 3, 4, 5 and 8: frequency mode, step size, power range and the run, then the branches the
-' run steps through.
+' Frequency mode, step size, power range and the run, then the branches the run steps through.
 <Collection("UI")>
 Public Class RunTests
     ' Sets the range and starts a run; Timer2 then only ticks when a test raises it.

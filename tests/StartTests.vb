@@ -1,4 +1,4 @@
-' Jobs 1 and 2: the start opens Form1 as the program sets it up, and closing saves the settings.
+' The start opens Form1 as the program sets it up, and closing saves the settings.
 <Collection("UI")>
 Public Class StartTests
     <Theory>
